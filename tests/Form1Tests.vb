@@ -221,4 +221,56 @@ Public Class Form1Tests
         g.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub DownloadSendsOneByteAColumnOverTheLine()
+        ' socat makes the line: the program's end at tty, what it sends goes into the file received.
+        Dim tty = IO.Path.GetFullPath("tty")
+        Dim received = IO.Path.GetFullPath("received")
+        IO.File.Delete(received)
+        Dim socat = Process.Start("socat", "-u PTY,link=" & tty & ",raw,echo=0 OPEN:" & received & ",creat")
+        Dim messages As New List(Of String)
+        Dim f As synovo.Form1
+        Try
+            While Not IO.File.Exists(tty) And Not socat.WaitForExit(20)
+            End While
+            f = NewForm1("header", "[PORT_NAME]", tty)
+            Draw(f, 0, 0)
+            Draw(f, 0, 7)
+            Draw(f, 1, 7)
+            Draw(f, 2, 4)
+            Draw(f, 2, 6)
+            Draw(f, 47, 0)
+            AnswerMessage("OK", messages)
+            f.Button1.PerformClick()
+            ' socat holds the line open after the port closes: give it the last byte, then stop it.
+            Threading.Thread.Sleep(300)
+        Finally
+            socat.Kill()
+            socat.WaitForExit()
+        End Try
+        Assert.Equal({"転送終了しました。"}, messages)
+
+        Dim expected(47) As Byte
+        expected(0) = 129
+        expected(1) = 1
+        expected(2) = 10
+        expected(47) = 128
+        Assert.Equal(expected, IO.File.ReadAllBytes(received))
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub DownloadToAPortThatCannotOpenSaysSoAndSendsNothing()
+        Dim f = NewForm1()
+        Dim messages As New List(Of String)
+        AnswerMessage("OK", messages)
+        Assert.False(Run(f, "download"))
+        AnswerMessage("OK", messages)
+        f.DownloadToolStripMenuItem.PerformClick()
+        Assert.Equal(2, messages.Count)
+        Assert.All(messages, Sub(m) Assert.StartsWith("通信ポート「COM1」で通信を開始できませんでした。", m))
+        Assert.True(f.Button1.Enabled)
+        f.Dispose()
+    End Sub
+
 End Class
