@@ -71,6 +71,7 @@ Public Class Form1Tests
     Public Sub DrawingLightsAndClearsCellsAndIgnoresTheOutside()
         Dim f = NewForm1()
         Draw(f, 3, 2)
+        Assert.Equal("3,2", Lit(f))
         Mouse(f, "Down", MouseButtons.Right, 3 * 16 + 1, 2 * 16 + 15)
         Assert.Equal("", Lit(f))
 
@@ -219,6 +220,20 @@ Public Class Form1Tests
         g.Show()
         Assert.Equal("/dev/ttyBoard", CType(Field(g, "m_ComPort"), IO.Ports.SerialPort).PortName)
         g.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsTheNameAndVersion()
+        Dim f = NewForm1()
+        Dim shown As String = Nothing
+        Answer("frmAbout", Sub(o)
+                               Dim d As synovo.frmAbout = o
+                               shown = d.LabelProductName.Text & " " & d.LabelVersion.Text
+                               d.OKButton.PerformClick()
+                           End Sub)
+        f.AboutToolStripMenuItem.PerformClick()
+        Assert.Equal("パターンエディタ GARTATIX WORKSHOP バージョン " & GetType(synovo.Form1).Assembly.GetName().Version.ToString(), shown)
+        f.Dispose()
     End Sub
 
     <Fact>
