@@ -54,8 +54,8 @@ Public Class Canvus
         Dim i, j As Integer
         Dim paintX, paintY As Integer
 
-        For i = 0 To m_PatternWidth
-            For j = 0 To m_PatternHeight
+        For i = 0 To m_PatternWidth - 1
+            For j = 0 To m_PatternHeight - 1
                 If (m_PatternData.getPattern(i, j) > 0) Then
                     paintX = i * m_CellWidth
                     paintY = j * m_CellHeight
@@ -72,7 +72,7 @@ Public Class Canvus
         Dim paintX, paintY As Integer
 
         ' 縦線を描画
-        For j = 0 To width + 1
+        For j = 0 To width
             paintX = j * m_CellWidth
             ' Shadow goes at paintX-1 and highlight at paintX-2, filling the 2-pixel gap left by
             ' the cells on the left.
@@ -81,7 +81,7 @@ Public Class Canvus
         Next
 
         ' 横線を描画
-        For j = 0 To height + 1
+        For j = 0 To height
             paintY = j * m_CellHeight
             m_ScreenGraphics.DrawLine(SystemPens.ButtonShadow, 0, paintY - 1, m_CellWidth * width, paintY - 1)
             m_ScreenGraphics.DrawLine(SystemPens.ButtonHighlight, 0, paintY - 2, m_CellWidth * width, paintY - 2)
@@ -91,7 +91,7 @@ Public Class Canvus
 
     Public Sub clear()
         m_PatternData.zeroClear()
-        Call paintAllDots()
+        Call paint()
     End Sub
 
 End Class

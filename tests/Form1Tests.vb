@@ -98,6 +98,11 @@ Public Class Form1Tests
         Draw(f, 5, 5)
         f.ClearToolStripMenuItem.PerformClick()
         Assert.Equal("", Lit(f))
+
+        ' Canvus.clear alone also wipes the cell off the screen.
+        Draw(f, 5, 5)
+        CType(Field(f, "m_Canvus"), synovo.Canvus).clear()
+        Assert.Equal(Color.Black.ToArgb(), CType(f.PictureBox1.Image, Bitmap).GetPixel(5 * 16 + 8, 5 * 16 + 8).ToArgb())
         f.Dispose()
     End Sub
 
