@@ -46,6 +46,7 @@ Public Class Form1
         putDotAtPicturebox(e.X, e.Y, e.Button)
 
         PictureBox1.Refresh()
+        g.Dispose()
     End Sub
 
     'Canvus上でマウスが動いたときの処理
@@ -55,6 +56,7 @@ Public Class Form1
         putDotAtPicturebox(e.X, e.Y, e.Button)
 
         PictureBox1.Refresh()
+        g.Dispose()
     End Sub
 
     'canvas上に書く
