@@ -235,9 +235,9 @@ Public Class Form1
             For x = 0 To m_PatternData.getWidth - 1
                 For y = 0 To m_PatternData.getHeight - 1
                     ' Reads one character per cell. Anything other than '1', including line
-                    ' breaks, clears that cell.
+                    ' breaks and the end of a short file, clears that cell.
                     zyusin = f.Read()
-                    If Chr(zyusin) = "1"c Then
+                    If zyusin = AscW("1"c) Then
                         m_PatternData.setPattern(1, x, y)
                     Else
                         m_PatternData.setPattern(0, x, y)

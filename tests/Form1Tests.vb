@@ -176,13 +176,20 @@ Public Class Form1Tests
         Assert.Equal("0,7 1,0", Lit(g))
         Assert.Equal(path & CAPTION, g.Text)
 
-        IO.File.WriteAllLines("other.ptn", {"gartatix.edu bravolor campus workshop2008.3 v2", New String("1"c, 384)})
+        ' A file that ends early opens with its missing cells dark, and with no message.
+        Dim shortPath = IO.Path.GetFullPath("short.ptn")
+        IO.File.WriteAllText(shortPath, "gartatix.edu bravolor campus workshop2008.3 v1" & vbCrLf & "111")
         Dim messages As New List(Of String)
         AnswerMessage("OK", messages)
+        Run(g, "loadFile", shortPath)
+        Assert.Equal("0,0 0,1 0,2", Lit(g))
+
+        ' The answer set above takes this file's box.
+        IO.File.WriteAllLines("other.ptn", {"gartatix.edu bravolor campus workshop2008.3 v2", New String("1"c, 384)})
         Run(g, "loadFile", IO.Path.GetFullPath("other.ptn"))
         Assert.Equal({"このファイルはKCG WORKSHOPパターンファイルではありません。"}, messages)
-        Assert.Equal("0,7 1,0", Lit(g))
-        Assert.Equal(path & CAPTION, g.Text)
+        Assert.Equal("0,0 0,1 0,2", Lit(g))
+        Assert.Equal(shortPath & CAPTION, g.Text)
         g.Dispose()
     End Sub
 
