@@ -177,6 +177,7 @@ Public Class Form1
 
 
             Catch ex As Exception ' パラメータ：オブジェクト型で参照する
+                If .IsOpen Then .Close()
                 'シリアルポートで正しく通信ができませんでした
                 MsgBox("通信ポート「" & .PortName & "」で通信を開始できませんでした。" & vbCrLf & _
                        "通信ポートが使用中か，ポートの設定が正しくない可能性があります。" & vbCrLf & vbCrLf & _

@@ -253,20 +253,37 @@ Public Class Form1Tests
         ' socat makes the line: the program's end at tty, what it sends goes into the file received.
         Dim tty = IO.Path.GetFullPath("tty")
         Dim received = IO.Path.GetFullPath("received")
-        IO.File.Delete(received)
-        Dim socat = Process.Start("socat", "-u PTY,link=" & tty & ",raw,echo=0 OPEN:" & received & ",creat")
+        Dim line = Function()
+                       IO.File.Delete(tty)
+                       IO.File.Delete(received)
+                       Dim started = Process.Start("socat", "-u PTY,link=" & tty & ",raw,echo=0 OPEN:" & received & ",creat")
+                       While Not IO.File.Exists(tty) And Not started.WaitForExit(20)
+                       End While
+                       Return started
+                   End Function
         Dim messages As New List(Of String)
-        Dim f As synovo.Form1
+        Dim f = NewForm1("header", "[PORT_NAME]", tty)
+        Draw(f, 0, 0)
+        Draw(f, 0, 7)
+        Draw(f, 1, 7)
+        Draw(f, 2, 4)
+        Draw(f, 2, 6)
+        Draw(f, 47, 0)
+
+        ' The line goes dead a second into the first transfer; the next one, on a new line, goes through.
+        Dim dropped = line()
+        Dim unplug As New Threading.Thread(Sub()
+                                               Threading.Thread.Sleep(1000)
+                                               dropped.Kill()
+                                           End Sub)
+        unplug.Start()
+        AnswerMessage("OK", messages)
+        f.Button1.PerformClick()
+        unplug.Join()
+        dropped.WaitForExit()
+
+        Dim socat = line()
         Try
-            While Not IO.File.Exists(tty) And Not socat.WaitForExit(20)
-            End While
-            f = NewForm1("header", "[PORT_NAME]", tty)
-            Draw(f, 0, 0)
-            Draw(f, 0, 7)
-            Draw(f, 1, 7)
-            Draw(f, 2, 4)
-            Draw(f, 2, 6)
-            Draw(f, 47, 0)
             AnswerMessage("OK", messages)
             f.Button1.PerformClick()
             ' socat holds the line open after the port closes: give it the last byte, then stop it.
@@ -275,7 +292,9 @@ Public Class Form1Tests
             socat.Kill()
             socat.WaitForExit()
         End Try
-        Assert.Equal({"転送終了しました。"}, messages)
+        Assert.Equal(2, messages.Count)
+        Assert.StartsWith("通信ポート「" & tty & "」で通信を開始できませんでした。", messages(0))
+        Assert.Equal("転送終了しました。", messages(1))
 
         Dim expected(47) As Byte
         expected(0) = 129
