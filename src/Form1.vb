@@ -373,10 +373,9 @@ Public Class Form1
             fileName = OpenFileDialog1.FileName
             loadFile(fileName)
             m_Canvus.paint()
+            ' Only when a file was chosen. Afterwards the undo buffer equals the shown pattern.
+            writeUndobuf() 'Undo用のバッファに書く
         End If
-        ' This runs whether or not a file was chosen. Afterwards the undo buffer equals the shown
-        ' pattern.
-        writeUndobuf() 'Undo用のバッファに書く
         PictureBox1.Refresh()
     End Sub
 

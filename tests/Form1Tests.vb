@@ -139,6 +139,9 @@ Public Class Form1Tests
         Draw(f, 2, 2)
         Draw(f, 10, 5)
         Mouse(f, "Move", MouseButtons.Left, 11 * 16, 5 * 16)
+        ' Cancelling the open dialog leaves the undo step as it was.
+        Answer("DialogForm", Sub(box) CType(box, Form).CancelButton.PerformClick())
+        f.OpenToolStripMenuItem.PerformClick()
         f.UndoToolStripMenuItem.PerformClick()
         Assert.Equal("2,2", Lit(f))
         f.UndoToolStripMenuItem.PerformClick()
