@@ -38,7 +38,6 @@ Public Class Form1
 
     'Canvus上で操作があったときの処理
     Private Sub PictureBox1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseDown
-        Dim g As Graphics = Graphics.FromImage(PictureBox1.Image) 'Canvusに対してのグラフィック
         ' Only a press takes the undo snapshot, not MouseMove. A whole drag stroke therefore
         ' undoes as one step.
         writeUndobuf() 'Undo用のバッファに書く
@@ -46,17 +45,14 @@ Public Class Form1
         putDotAtPicturebox(e.X, e.Y, e.Button)
 
         PictureBox1.Refresh()
-        g.Dispose()
     End Sub
 
     'Canvus上でマウスが動いたときの処理
     Private Sub PictureBox1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove
-        Dim g As Graphics = Graphics.FromImage(PictureBox1.Image) 'Canvusに対してのグラフィック
         'ドットを打つ
         putDotAtPicturebox(e.X, e.Y, e.Button)
 
         PictureBox1.Refresh()
-        g.Dispose()
     End Sub
 
     'canvas上に書く
@@ -108,7 +104,6 @@ Public Class Form1
         PictureBox1.Refresh()
 
         'ポートの存在チェック
-        Dim cPortName As String = m_ComPort.PortName
         Try 'ポートがあるか
             ' Finding no ports, or failing to list them, only shows a warning. Transfers can still
             ' be attempted later.
