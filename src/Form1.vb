@@ -132,7 +132,7 @@ Public Class Form1
             Me.Text = m_FileName
         End If
         If m_flagUpdate = True Then Me.Text = Me.Text & "*"
-        Me.Text = Me.Text & " - パターンエディタ GARTATIX WORKSHOP"
+        Me.Text = Me.Text & " - " & FORM_CAPTION
     End Sub
 
 
@@ -143,7 +143,6 @@ Public Class Form1
         Dim outpattern(m_PatternData.getWidth) As Byte '出力用パターン
         Dim buf As Integer '二進数列作成のための使い捨て
         Dim x, y As Integer 'ループカウンタ
-        Dim sleepTime As Integer = COM_WAIT
 
         'パターンの作成
         For x = 0 To m_PatternData.getWidth
@@ -166,7 +165,7 @@ Public Class Form1
                     .Write(outpattern, x, 1)
                     ' Each column byte is followed by a COM_WAIT pause. With 48 columns, one
                     ' transfer blocks the UI thread for about 48 × 100 ms = 4.8 s.
-                    System.Threading.Thread.Sleep(sleepTime)
+                    System.Threading.Thread.Sleep(COM_WAIT)
                 Next
                 If .IsOpen Then .Close()
 
